@@ -21,8 +21,12 @@ Public Class SplashTests
         WithModal(Of FormSplash)(Sub() f.ShowDialog(),
             Sub(s)
                 ' A character (WM_CHAR) sent to the picture reaches the form through KeyPreview.
-                Dim name = If(how = "key", "WndProc", "OnClick")
-                Dim arg = If(how = "key", CObj(Message.Create(s.Image1.Handle, &H102, New IntPtr(AscW("x"c)), IntPtr.Zero)), EventArgs.Empty)
+                Dim name = "OnClick"
+                Dim arg As Object = EventArgs.Empty
+                If how = "key" Then
+                    name = "WndProc"
+                    arg = Message.Create(s.Image1.Handle, &H102, New IntPtr(AscW("x"c)), IntPtr.Zero)
+                End If
                 GetType(Control).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(s.Image1, {arg})
             End Sub)
         Assert.InRange(watch.ElapsedMilliseconds, 0, 2000)
