@@ -4,7 +4,7 @@ Public Class frmOption
     ''' Copies the dialog choices into shared program state, then hides the form rather than closing
     ''' it.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRet.Click
+    Private Sub btnRet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRet.Click
 
         ' If no mail radio button is checked, strUseMail keeps its previous value.
         If rbMail_BASP.Checked = True Then
