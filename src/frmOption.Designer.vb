@@ -17,7 +17,7 @@ Partial Class frmOption
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents btnRet As System.Windows.Forms.Button
     Friend WithEvents rbMail_BASP As System.Windows.Forms.RadioButton
-    Friend WithEvents rbMail_MAPI As System.Windows.Forms.RadioButton
+    Friend WithEvents rbMail_CDO As System.Windows.Forms.RadioButton
     Friend WithEvents rbHelp_LOCAL As System.Windows.Forms.RadioButton
     Friend WithEvents rbHelp_NET As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
@@ -36,7 +36,7 @@ Partial Class frmOption
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.rbMail_DotNet = New System.Windows.Forms.RadioButton
         Me.rbMail_BSMTP = New System.Windows.Forms.RadioButton
-        Me.rbMail_MAPI = New System.Windows.Forms.RadioButton
+        Me.rbMail_CDO = New System.Windows.Forms.RadioButton
         Me.rbMail_BASP = New System.Windows.Forms.RadioButton
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.rbHelp_NET = New System.Windows.Forms.RadioButton
@@ -66,7 +66,7 @@ Partial Class frmOption
         '
         Me.GroupBox1.Controls.Add(Me.rbMail_DotNet)
         Me.GroupBox1.Controls.Add(Me.rbMail_BSMTP)
-        Me.GroupBox1.Controls.Add(Me.rbMail_MAPI)
+        Me.GroupBox1.Controls.Add(Me.rbMail_CDO)
         Me.GroupBox1.Controls.Add(Me.rbMail_BASP)
         Me.GroupBox1.Location = New System.Drawing.Point(8, 8)
         Me.GroupBox1.Name = "GroupBox1"
@@ -95,15 +95,15 @@ Partial Class frmOption
         Me.rbMail_BSMTP.Text = "BSMTP使用"
         Me.rbMail_BSMTP.Visible = False
         '
-        'rbMail_MAPI
+        'rbMail_CDO
         '
-        Me.rbMail_MAPI.Enabled = False
-        Me.rbMail_MAPI.Location = New System.Drawing.Point(16, 48)
-        Me.rbMail_MAPI.Name = "rbMail_MAPI"
-        Me.rbMail_MAPI.Size = New System.Drawing.Size(96, 16)
-        Me.rbMail_MAPI.TabIndex = 1
-        Me.rbMail_MAPI.Text = "CDOSYS使用"
-        Me.rbMail_MAPI.Visible = False
+        Me.rbMail_CDO.Enabled = False
+        Me.rbMail_CDO.Location = New System.Drawing.Point(16, 48)
+        Me.rbMail_CDO.Name = "rbMail_CDO"
+        Me.rbMail_CDO.Size = New System.Drawing.Size(96, 16)
+        Me.rbMail_CDO.TabIndex = 1
+        Me.rbMail_CDO.Text = "CDOSYS使用"
+        Me.rbMail_CDO.Visible = False
         '
         'rbMail_BASP
         '

@@ -9,7 +9,7 @@ Public Class frmOption
         ' If no mail radio button is checked, strUseMail keeps its previous value.
         If rbMail_BASP.Checked = True Then
             strUseMail = "BASP"
-        ElseIf rbMail_MAPI.Checked = True Then
+        ElseIf rbMail_CDO.Checked = True Then
             strUseMail = "CDO"
         ElseIf rbMail_BSMTP.Checked = True Then
             strUseMail = "BSMTP"
@@ -52,7 +52,7 @@ Public Class frmOption
         If strUseMail = "BASP" Then
             Me.rbMail_BASP.Checked = True
         ElseIf strUseMail = "CDO" Then
-            Me.rbMail_MAPI.Checked = True
+            Me.rbMail_CDO.Checked = True
         ElseIf strUseMail = "BSMTP" Then
             Me.rbMail_BSMTP.Checked = True
         ElseIf strUseMail = "DOTNET" Then
@@ -78,7 +78,7 @@ Public Class frmOption
         GroupBox3.Enabled = True
     End Sub
 
-    Private Sub rbMail_MAPI_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbMail_MAPI.CheckedChanged
+    Private Sub rbMail_CDO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbMail_CDO.CheckedChanged
         GroupBox3.Enabled = False
     End Sub
 

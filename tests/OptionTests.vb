@@ -50,7 +50,7 @@ Public Class OptionTests
         Dim seen As New List(Of Boolean)
         WithModal(Of frmOption)(Sub() Call New frmOption().ShowDialog(),
             Sub(f)
-                For Each rb In {f.rbMail_MAPI, f.rbMail_BASP, f.rbMail_BSMTP, f.rbMail_DotNet}
+                For Each rb In {f.rbMail_CDO, f.rbMail_BASP, f.rbMail_BSMTP, f.rbMail_DotNet}
                     rb.Checked = True
                     seen.Add(f.GroupBox3.Enabled)
                 Next
